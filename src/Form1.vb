@@ -20,12 +20,12 @@ Public Class Form1
     Private mouseOffset As Point
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' &H2000 is 8192, the divisor of the "kb" branch of Timer1_Tick, so these ranges match
+        ' &H400 is 1024, the divisor of the "kb" branch of Timer1_Tick, so these ranges match
         ' what it writes before any unit button is pressed.
-        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / &H2000
-        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / &H2000
-        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / &H2000
-        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / &H2000
+        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / &H400
+        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / &H400
+        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / &H400
+        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / &H400
         Timer1.Start()
         NotifyIcon1.Visible = True
         ' If x.txt or y.txt is missing or unreadable, the Catch seeds both files from the current
@@ -58,20 +58,20 @@ Public Class Form1
         ' Only a branch whose string matches mode.Text runs. Any other value leaves every bar and
         ' label unchanged.
         If mode.Text = "kb" Then
-            v1.Text = My.Computer.Info.TotalVirtualMemory / 8192
-            v2.Text = My.Computer.Info.TotalPhysicalMemory / 8192
+            v1.Text = My.Computer.Info.TotalVirtualMemory / 1024
+            v2.Text = My.Computer.Info.TotalPhysicalMemory / 1024
             ' The Double quotient is rounded to Integer on assignment. It must not exceed
             ' bar2.Maximum, which Load or the unit buttons set with the same divisor, or
             ' ProgressBar throws ArgumentOutOfRangeException.
-            bar2.Value = My.Computer.Info.AvailableVirtualMemory / 8192
+            bar2.Value = My.Computer.Info.AvailableVirtualMemory / 1024
             l2.Text = bar2.Value & "  kilobytes / KB"
-            bar4.Value = My.Computer.Info.AvailablePhysicalMemory / 8192
+            bar4.Value = My.Computer.Info.AvailablePhysicalMemory / 1024
             l4.Text = bar4.Value & "  kilobytes / KB"
 
             ' CInt reads v1.Text while it still holds only the number. The unit suffix is appended
             ' at the end of the branch, so appending it earlier makes CInt fail. Used memory is
-            ' total minus available. For example, 8 GiB total / 8192 = 1048576, and with 262144
-            ' available that gives 786432.
+            ' total minus available. For example, 8 GiB total / 1024 = 8388608, and with 2097152
+            ' available that gives 6291456.
             indicator1.Value = CInt(v1.Text)
             indicator1.Value -= bar2.Value
             bar1.Value = indicator1.Value
@@ -87,37 +87,36 @@ Public Class Form1
             v2.Text = v2.Text & "  KB"
         End If
         If mode.Text = "bit" Then
-            v1.Text = My.Computer.Info.TotalVirtualMemory / 8
-            v2.Text = My.Computer.Info.TotalPhysicalMemory / 8
-            bar2.Value = My.Computer.Info.AvailableVirtualMemory / 8
-            l2.Text = bar2.Value & "  bytes"
-            bar4.Value = My.Computer.Info.AvailablePhysicalMemory / 8
-            l4.Text = bar4.Value & "  bytes"
+            v1.Text = My.Computer.Info.TotalVirtualMemory
+            v2.Text = My.Computer.Info.TotalPhysicalMemory
+            l2.Text = My.Computer.Info.AvailableVirtualMemory
+            bar2.Value = l2.Text / 1024
+            l4.Text = My.Computer.Info.AvailablePhysicalMemory
+            bar4.Value = l4.Text / 1024
 
-            ' Here values are only divided by 8. At 16 GiB or more, 17179869184 / 8 = 2147483648
-            ' exceeds Integer's 2147483647, so CInt or the Value assignment overflows.
-            indicator1.Value = CInt(v1.Text)
-            indicator1.Value -= bar2.Value
-            bar1.Value = indicator1.Value
-            l1.Text = bar1.Value & "  bytes"
+            ' Byte counts pass Integer's 2147483647 from 2 GiB on, so the labels hold them as Long
+            ' and the bars keep the KB range that Button2_Click sets.
+            l1.Text = CLng(v1.Text) - CLng(l2.Text)
+            bar1.Value = l1.Text / 1024
+            l1.Text = l1.Text & "  bytes"
 
-            indicator2.Value = CInt(v2.Text)
-            indicator2.Value -= bar4.Value
-            bar3.Value = indicator2.Value
-            l2.Text = bar2.Value & "  bytes"
-            l3.Text = bar3.Value & "  bytes"
+            l3.Text = CLng(v2.Text) - CLng(l4.Text)
+            bar3.Value = l3.Text / 1024
+            l2.Text = l2.Text & "  bytes"
+            l3.Text = l3.Text & "  bytes"
+            l4.Text = l4.Text & "  bytes"
 
             v1.Text = v1.Text & "  bytes"
             v2.Text = v2.Text & "  bytes"
         End If
 
         If mode.Text = "mb" Then
-            ' 8388608 is 8192 × 1024, the same divisor Button4_Click uses for Maximum.
-            v1.Text = My.Computer.Info.TotalVirtualMemory / 8388608
-            v2.Text = My.Computer.Info.TotalPhysicalMemory / 8388608
-            bar2.Value = My.Computer.Info.AvailableVirtualMemory / 8388608
+            ' 1048576 is 1024 × 1024, the same divisor Button4_Click uses for Maximum.
+            v1.Text = My.Computer.Info.TotalVirtualMemory / 1048576
+            v2.Text = My.Computer.Info.TotalPhysicalMemory / 1048576
+            bar2.Value = My.Computer.Info.AvailableVirtualMemory / 1048576
             l2.Text = bar2.Value & "  megabytes / MB"
-            bar4.Value = My.Computer.Info.AvailablePhysicalMemory / 8388608
+            bar4.Value = My.Computer.Info.AvailablePhysicalMemory / 1048576
             l4.Text = bar4.Value & "  megabytes / MB"
 
 
@@ -454,30 +453,30 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Timer1.Stop()
         mode.Text = "bit"
-        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 8
-        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 8
-        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 8
-        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 8
+        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
+        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
         Timer1.Start()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Timer1.Stop()
         mode.Text = "mb"
-        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 8388608
-        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 8388608
-        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 8388608
-        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 8388608
+        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 1048576
+        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 1048576
+        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 1048576
+        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 1048576
         Timer1.Start()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Timer1.Stop()
         mode.Text = "kb"
-        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 8192
-        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 8192
-        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 8192
-        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 8192
+        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
+        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
         Timer1.Start()
     End Sub
 
