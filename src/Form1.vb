@@ -275,8 +275,8 @@ Public Class Form1
     ''' <summary>
     ''' con.Text holds the source unit. The first unit button pressed after undo sets it, and that
     ''' click has no matching branch, so nothing converts. Later clicks convert t.Text from con's
-    ''' unit. con is not changed afterwards, so each further click reconverts the current text from
-    ''' that same unit. Factors count bits: byte 8, kb 8192, mb 8388608, gb 8589934592.
+    ''' unit, and con then takes the clicked unit, so each further click converts the shown value
+    ''' from the unit it is in. Factors count bits: byte 8, kb 8192, mb 8388608, gb 8589934592.
     ''' </summary>
     Private Sub b1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1.Click
         Label5.Text = "To Value:"
@@ -307,6 +307,7 @@ Public Class Form1
 
         End If
 
+        con.Text = "bit"
     End Sub
 
     Private Sub b4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b4.Click
@@ -338,6 +339,7 @@ Public Class Form1
         If con.Text = "gb" Then
             t.Text = Val(t.Text) * Val(8589934592) / Val(8388608)
         End If
+        con.Text = "mb"
     End Sub
 
     Private Sub b3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b3.Click
@@ -369,6 +371,7 @@ Public Class Form1
         If con.Text = "gb" Then
             t.Text = Val(t.Text) * Val(8589934592) / Val(8192)
         End If
+        con.Text = "kb"
     End Sub
 
     Private Sub b2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b2.Click
@@ -399,6 +402,7 @@ Public Class Form1
         If con.Text = "gb" Then
             t.Text = Val(t.Text) * Val(8589934592) / Val(8)
         End If
+        con.Text = "byte"
     End Sub
 
     Private Sub b5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b5.Click
@@ -431,6 +435,7 @@ Public Class Form1
 
         End If
 
+        con.Text = "gb"
     End Sub
     ''' <summary>
     ''' Clearing con lets the next unit button choose the source unit again.

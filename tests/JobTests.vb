@@ -119,6 +119,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub LaterUnitClicksConvertTheShownValue()
+        Using f = ShowForm()
+            f.t.Text = "2048"
+            f.b3.PerformClick()
+            f.b4.PerformClick()
+            f.b4.PerformClick()
+            Assert.Equal("2", f.t.Text)
+            f.b2.PerformClick()
+            Assert.Equal("2097152", f.t.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DropDownListsTheBarsAndClearResetsTheConverter()
         Using f = ShowForm()
             f.t.DroppedDown = True
