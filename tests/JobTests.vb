@@ -134,6 +134,7 @@ Public Class JobTests
     <Fact>
     Public Sub DropDownListsTheBarsAndClearResetsTheConverter()
         Using f = ShowForm()
+            f.Timer1.Stop() ' so no tick moves the bars between the drop-down and the reading
             f.t.DroppedDown = True
             Pump(50)
             f.t.DroppedDown = False
