@@ -20,12 +20,12 @@ Public Class Form1
     Private mouseOffset As Point
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' &H400 is 1024, the divisor of the "kb" branch of Timer1_Tick, so these ranges match
-        ' what it writes before any unit button is pressed.
-        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / &H400
-        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / &H400
-        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / &H400
-        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / &H400
+        ' 1024 is the divisor of the "kb" branch of Timer1_Tick, so these ranges match what it
+        ' writes before any unit button is pressed.
+        bar1.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar2.Maximum = My.Computer.Info.TotalVirtualMemory / 1024
+        bar3.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
+        bar4.Maximum = My.Computer.Info.TotalPhysicalMemory / 1024
         Timer1.Start()
         NotifyIcon1.Visible = True
         ' If x.txt or y.txt is missing or unreadable, the Catch seeds both files from the current
