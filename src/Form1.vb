@@ -292,18 +292,18 @@ Public Class Form1
             con.Text = "bit"
         End If
         If con.Text = "byte" Then
-            t.Text = Val(t.Text) * Val(8)
+            t.Text = Val(t.Text) * 8
         End If
         If con.Text = "kb" Then
-            t.Text = Val(t.Text) * Val(8192)
+            t.Text = Val(t.Text) * 8192
 
         End If
         If con.Text = "mb" Then
-            t.Text = Val(t.Text) * Val(8388608)
+            t.Text = Val(t.Text) * 8388608
 
         End If
         If con.Text = "gb" Then
-            t.Text = Val(t.Text) * Val(8589934592)
+            t.Text = Val(t.Text) * 8589934592
 
         End If
 
@@ -324,20 +324,20 @@ Public Class Form1
             con.Text = "mb"
         End If
         If con.Text = "bit" Then
-            t.Text = Val(t.Text) / Val(8388608)
+            t.Text = Val(t.Text) / 8388608
         End If
 
         If con.Text = "byte" Then
-            t.Text = Val(t.Text) * Val(8) / Val(8388608)
+            t.Text = Val(t.Text) * 8 / 8388608
         End If
         If con.Text = "kb" Then
             ' For example, 2048 kb becomes 2048 × 8192 / 8388608 = 2. Val yields 0 for text that
             ' does not start with a number.
-            t.Text = Val(t.Text) * Val(8192) / Val(8388608)
+            t.Text = Val(t.Text) * 8192 / 8388608
         End If
 
         If con.Text = "gb" Then
-            t.Text = Val(t.Text) * Val(8589934592) / Val(8388608)
+            t.Text = Val(t.Text) * 8589934592 / 8388608
         End If
         con.Text = "mb"
     End Sub
@@ -358,18 +358,18 @@ Public Class Form1
             con.Text = "kb"
         End If
         If con.Text = "bit" Then
-            t.Text = Val(t.Text) / Val(8192)
+            t.Text = Val(t.Text) / 8192
         End If
 
         If con.Text = "byte" Then
-            t.Text = Val(t.Text) * Val(8) / Val(8192)
+            t.Text = Val(t.Text) * 8 / 8192
         End If
 
         If con.Text = "mb" Then
-            t.Text = Val(t.Text) * Val(8388608) / Val(8192)
+            t.Text = Val(t.Text) * 8388608 / 8192
         End If
         If con.Text = "gb" Then
-            t.Text = Val(t.Text) * Val(8589934592) / Val(8192)
+            t.Text = Val(t.Text) * 8589934592 / 8192
         End If
         con.Text = "kb"
     End Sub
@@ -389,18 +389,18 @@ Public Class Form1
             con.Text = "byte"
         End If
         If con.Text = "bit" Then
-            t.Text = Val(t.Text) / Val(8)
+            t.Text = Val(t.Text) / 8
         End If
 
         If con.Text = "kb" Then
-            t.Text = Val(t.Text) * Val(8192) / Val(8)
+            t.Text = Val(t.Text) * 8192 / 8
         End If
 
         If con.Text = "mb" Then
-            t.Text = Val(t.Text) * Val(8388608) / Val(8)
+            t.Text = Val(t.Text) * 8388608 / 8
         End If
         If con.Text = "gb" Then
-            t.Text = Val(t.Text) * Val(8589934592) / Val(8)
+            t.Text = Val(t.Text) * 8589934592 / 8
         End If
         con.Text = "byte"
     End Sub
@@ -420,18 +420,18 @@ Public Class Form1
             con.Text = "gb"
         End If
         If con.Text = "bit" Then
-            t.Text = Val(t.Text) / Val(8589934592)
+            t.Text = Val(t.Text) / 8589934592
         End If
 
         If con.Text = "byte" Then
-            t.Text = Val(t.Text) * Val(8) / Val(8589934592)
+            t.Text = Val(t.Text) * 8 / 8589934592
         End If
         If con.Text = "kb" Then
-            t.Text = Val(t.Text) * Val(8192) / Val(8589934592)
+            t.Text = Val(t.Text) * 8192 / 8589934592
 
         End If
         If con.Text = "mb" Then
-            t.Text = Val(t.Text) * Val(8388608) / Val(8589934592)
+            t.Text = Val(t.Text) * 8388608 / 8589934592
 
         End If
 
