@@ -206,10 +206,10 @@ Public Class Form1
 
     ''' <summary>
     ''' The form grows 1 pixel per 10 ms tick until Height equals 526; starting from 365 that takes
-    ''' 161 ticks. The string is converted implicitly for the comparison.
+    ''' 161 ticks.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        If Not Me.Height = "526" Then
+        If Not Me.Height = 526 Then
             Me.Height += 1
         Else
             stop1()
@@ -229,7 +229,7 @@ Public Class Form1
     ''' This mirrors Timer2_Tick, shrinking the form to 365.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        If Not Me.Height = "365" Then
+        If Not Me.Height = 365 Then
             Me.Height = Height - 1
         Else
             stop1()
